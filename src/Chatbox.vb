@@ -80,7 +80,7 @@ Public Class Chatbox
         ElseIf temptalk.Text.Contains("how do you do?") Or temptalk.Text.Contains("How do you do?") Or temptalk.Text.Contains("how you do?") Or temptalk.Text.Contains("How you do?") Then
             ShowingChat.Text = ShowingChat.Text + vbNewLine + " PC: I am doing fine."
 
-        ElseIf temptalk.Text.Contains("I am fine") Or temptalk.Text.Contains("i am fine") Or temptalk.Text.Contains("I'm fine") Or temptalk.Text.Contains("I'm fine") Or temptalk.Text.Contains("I'm f9") Or temptalk.Text.Contains("i'm f9") Then
+        ElseIf temptalk.Text.Contains("I am fine") Or temptalk.Text.Contains("i am fine") Or temptalk.Text.Contains("I'm fine") Or temptalk.Text.Contains("i'm fine") Or temptalk.Text.Contains("I'm f9") Or temptalk.Text.Contains("i'm f9") Then
             ShowingChat.Text = ShowingChat.Text + vbNewLine + " PC: good!"
 
         ElseIf temptalk.Text.Contains(" :)") Or temptalk.Text.Contains(" :-)") Or temptalk.Text.Contains(" :}") Or temptalk.Text.Contains(" :-}") Or temptalk.Text.Contains(" :D") Or temptalk.Text.Contains(" :-D") Then
