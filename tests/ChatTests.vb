@@ -6,6 +6,7 @@ Public Class ChatTests
         For Each form In Application.OpenForms.Cast(Of Form).ToArray()
             form.Dispose()
         Next
+        ' Lets the windows go from the display before ProgramTests looks for the program's own.
         Application.DoEvents()
     End Sub
 
