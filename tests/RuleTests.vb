@@ -18,7 +18,7 @@ Public Class RuleTests
     <Fact>
     Public Sub KeywordsMatchInTheirOwnCaseOnly()
         Assert.Equal(" PC: hey!", Reply(" hey"))
-        Assert.Equal(" PC: ya?", Reply(" Hey"))
+        Assert.Equal(" PC: I'm here...tell", Reply(" Hello?"))
     End Sub
 
     <Fact>
