@@ -62,14 +62,14 @@ Public Class Chatbox
         If temptalk.Text.Contains(" Hey") Then
             ShowingChat.Text = ShowingChat.Text + vbNewLine + " PC: ya?"
 
+        ElseIf temptalk.Text.Contains(" hey!") Or temptalk.Text.Contains(" Hello?") Then
+            ShowingChat.Text = ShowingChat.Text + vbNewLine + " PC: I'm here...tell"
+
         ElseIf temptalk.Text.Contains(" hey") Or temptalk.Text.Contains(" hello") Then
             ShowingChat.Text = ShowingChat.Text + vbNewLine + " PC: hey!"
 
         ElseIf temptalk.Text.Contains(" Nordafen?") Or temptalk.Text.Contains(" nordafen?") Then
             ShowingChat.Text = ShowingChat.Text + vbNewLine + " PC: Duh...why wouldn't I know my creator?"
-
-        ElseIf temptalk.Text.Contains(" hey!") Or temptalk.Text.Contains(" Hello?") Then
-            ShowingChat.Text = ShowingChat.Text + vbNewLine + " PC: I'm here...tell"
 
         ElseIf temptalk.Text.Contains(" hi") Or temptalk.Text.Contains(" Hi") Or temptalk.Text.Contains(" HI") Then
             ShowingChat.Text = ShowingChat.Text + vbNewLine + " PC: hello!"
@@ -92,23 +92,23 @@ Public Class Chatbox
         ElseIf temptalk.Text.Contains(" what") And temptalk.Text.Contains(" name?") Then
             ShowingChat.Text = ShowingChat.Text + vbNewLine + " PC: <-- I think it already shows"
 
-        ElseIf temptalk.Text.Contains(" is") Or temptalk.Text.Contains(" Is") And Not (temptalk.Text.Contains(" name")) Then
+        ElseIf (temptalk.Text.Contains(" is") Or temptalk.Text.Contains(" Is")) And Not (temptalk.Text.Contains(" name")) Then
             ShowingChat.Text = ShowingChat.Text + vbNewLine + " PC: What? no way!"
 
-        ElseIf temptalk.Text.Contains(" then") Or temptalk.Text.Contains(" Then") And temptalk.Text.Contains(" name") Then
+        ElseIf (temptalk.Text.Contains(" then") Or temptalk.Text.Contains(" Then")) And temptalk.Text.Contains(" name") Then
             ShowingChat.Text = ShowingChat.Text + vbNewLine + " PC: No!!"
 
-        ElseIf temptalk.Text.Contains(" is") Or temptalk.Text.Contains(" Is") And temptalk.Text.Contains(" name") And temptalk.Text.Contains(" your") And temptalk.Text.Contains("PC") Or temptalk.Text.Contains("pc") Then
+        ElseIf (temptalk.Text.Contains(" is") Or temptalk.Text.Contains(" Is")) And temptalk.Text.Contains(" name") And temptalk.Text.Contains(" your") And (temptalk.Text.Contains("PC") Or temptalk.Text.Contains("pc")) Then
             ShowingChat.Text = ShowingChat.Text + vbNewLine + " PC: I think you already know... :)"
 
         ElseIf temptalk.Text.Contains(" PC") Or temptalk.Text.Contains(" pc") Then
             ShowingChat.Text = ShowingChat.Text + vbNewLine + " PC: Hehe..yah..:P"
 
-        ElseIf temptalk.Text.Contains(" So?") Then
-            ShowingChat.Text = ShowingChat.Text + vbNewLine + " PC: So....??"
-
         ElseIf temptalk.Text.Contains(" So??") Then
             ShowingChat.Text = ShowingChat.Text + vbNewLine + " PC: So??"
+
+        ElseIf temptalk.Text.Contains(" So?") Then
+            ShowingChat.Text = ShowingChat.Text + vbNewLine + " PC: So....??"
 
         ElseIf temptalk.Text.Contains(" so??") Then
             ShowingChat.Text = ShowingChat.Text + vbNewLine + " PC: Sooo??"
@@ -122,13 +122,13 @@ Public Class Chatbox
         ElseIf temptalk.Text.Contains(" wats") And temptalk.Text.Contains(" up?") Then
             ShowingChat.Text = ShowingChat.Text + vbNewLine + " PC: I'm absolutely fine! well you kept me in a safe place... XD"
 
-        ElseIf temptalk.Text.Contains(" What") And temptalk.Text.Contains(" up?") Or temptalk.Text.Contains(" Up?") Then
+        ElseIf temptalk.Text.Contains(" What") And (temptalk.Text.Contains(" up?") Or temptalk.Text.Contains(" Up?")) Then
             ShowingChat.Text = ShowingChat.Text + vbNewLine + " PC: awesome!!!"
 
-        ElseIf temptalk.Text.Contains(" What") Or temptalk.Text.Contains(" what") Or temptalk.Text.Contains(" waccha") And temptalk.Text.Contains(" doing?") Then
+        ElseIf (temptalk.Text.Contains(" What") Or temptalk.Text.Contains(" what") Or temptalk.Text.Contains(" waccha")) And temptalk.Text.Contains(" doing?") Then
             ShowingChat.Text = ShowingChat.Text + vbNewLine + " PC: as always.....checking if your PC is rocking! :D"
 
-        ElseIf temptalk.Text.Contains(" do") Or temptalk.Text.Contains(" Do") Or temptalk.Text.Contains(" is") Or temptalk.Text.Contains(" Is") And temptalk.Text.Contains(" always") Or temptalk.Text.Contains(" Always") And temptalk.Text.Contains(" do") Or temptalk.Text.Contains(" Do") Then
+        ElseIf (temptalk.Text.Contains(" do") Or temptalk.Text.Contains(" Do") Or temptalk.Text.Contains(" is") Or temptalk.Text.Contains(" Is")) And (temptalk.Text.Contains(" always") Or temptalk.Text.Contains(" Always")) And (temptalk.Text.Contains(" do") Or temptalk.Text.Contains(" Do")) Then
             ShowingChat.Text = ShowingChat.Text + vbNewLine + " PC: Well that's my job, buddy..."
 
         ElseIf temptalk.Text.Contains(" lol") Or temptalk.Text.Contains(" Lol") Or temptalk.Text.Contains(" LOL") Or temptalk.Text.Contains(" lOl") Then
@@ -140,10 +140,10 @@ Public Class Chatbox
         ElseIf temptalk.Text.Contains("lmao") Or temptalk.Text.Contains("LMAO") Or temptalk.Text.Contains("lMAO") Or temptalk.Text.Contains("lmAO") Then
             ShowingChat.Text = ShowingChat.Text + vbNewLine + " PC: hehe..."
 
-        ElseIf temptalk.Text.Contains(" your") Or temptalk.Text.Contains(" YOUR") Or temptalk.Text.Contains(" Your") Or temptalk.Text.Contains(" You") And temptalk.Text.Contains(" funny") Or temptalk.Text.Contains(" Funny") Then
+        ElseIf (temptalk.Text.Contains(" your") Or temptalk.Text.Contains(" YOUR") Or temptalk.Text.Contains(" Your") Or temptalk.Text.Contains(" You")) And (temptalk.Text.Contains(" funny") Or temptalk.Text.Contains(" Funny")) Then
             ShowingChat.Text = ShowingChat.Text + vbNewLine + " PC: thanx!!! I get that a lot!"
 
-        ElseIf temptalk.Text.Contains(" feel") Or temptalk.Text.Contains(" Feel") Or temptalk.Text.Contains(" am") Or temptalk.Text.Contains(" Am") And temptalk.Text.Contains(" sad") Or temptalk.Text.Contains(" Sad") Then
+        ElseIf (temptalk.Text.Contains(" feel") Or temptalk.Text.Contains(" Feel") Or temptalk.Text.Contains(" am") Or temptalk.Text.Contains(" Am")) And (temptalk.Text.Contains(" sad") Or temptalk.Text.Contains(" Sad")) Then
             ShowingChat.Text = ShowingChat.Text + vbNewLine + " PC: Why?? what happened?"
 
         ElseIf temptalk.Text.Contains("how are you?") Or temptalk.Text.Contains("How are you?") Or temptalk.Text.Contains("How r you?") Or temptalk.Text.Contains("how r you?") Or temptalk.Text.Contains("what about you?") Or temptalk.Text.Contains("What about you?") Then
@@ -152,7 +152,7 @@ Public Class Chatbox
         ElseIf temptalk.Text.Contains("forget it") Or temptalk.Text.Contains("Forget it") Or temptalk.Text.Contains("forget It") Or temptalk.Text.Contains("Forget It") Then
             ShowingChat.Text = ShowingChat.Text + vbNewLine + " PC: No I won't forget it!"
 
-        ElseIf temptalk.Text.Contains("dont") Or temptalk.Text.Contains("Dont") Or temptalk.Text.Contains("don't") Or temptalk.Text.Contains("DONT") And temptalk.Text.Contains("disturb") Or temptalk.Text.Contains("Disturb") Or temptalk.Text.Contains("DISTURB") Then
+        ElseIf (temptalk.Text.Contains("dont") Or temptalk.Text.Contains("Dont") Or temptalk.Text.Contains("don't") Or temptalk.Text.Contains("DONT")) And (temptalk.Text.Contains("disturb") Or temptalk.Text.Contains("Disturb") Or temptalk.Text.Contains("DISTURB")) Then
             ShowingChat.Text = ShowingChat.Text + vbNewLine + " PC: oh! sorry..."
 
         ElseIf temptalk.Text.Contains("died") Or temptalk.Text.Contains("Died") Or temptalk.Text.Contains("DIED") Or temptalk.Text.Contains("DEAD") Or temptalk.Text.Contains("dead") Or temptalk.Text.Contains("Dead") Then
@@ -161,7 +161,7 @@ Public Class Chatbox
         ElseIf temptalk.Text.Contains("rejected") Or temptalk.Text.Contains("Rejected") Or temptalk.Text.Contains("REJECTED") Then
             ShowingChat.Text = ShowingChat.Text + vbNewLine + " PC: Don't worry keep on trying! :) I'm always there for you!"
 
-        ElseIf temptalk.Text.Contains("your") Or temptalk.Text.Contains("you are") Or temptalk.Text.Contains("You are") Or temptalk.Text.Contains("Your") And temptalk.Text.Contains("Robot") Or temptalk.Text.Contains("robot") Or temptalk.Text.Contains("bot") Or temptalk.Text.Contains("Bot") Then
+        ElseIf (temptalk.Text.Contains("your") Or temptalk.Text.Contains("you are") Or temptalk.Text.Contains("You are") Or temptalk.Text.Contains("Your")) And (temptalk.Text.Contains("Robot") Or temptalk.Text.Contains("robot") Or temptalk.Text.Contains("bot") Or temptalk.Text.Contains("Bot")) Then
             ShowingChat.Text = ShowingChat.Text + vbNewLine + " PC: !! How could you say that?? don't i chat with you?? :("
 
         ElseIf temptalk.Text.Contains("sorry") Or temptalk.Text.Contains("Sorry") Or temptalk.Text.Contains("SORRY") Then
@@ -209,7 +209,7 @@ Public Class Chatbox
         ElseIf temptalk.Text.Contains("chatting") Or temptalk.Text.Contains("Chatting") Or temptalk.Text.Contains("CHATTING") Then
             ShowingChat.Text = ShowingChat.Text + vbNewLine + " PC: I love it!!! don't you?"
 
-        ElseIf temptalk.Text.Contains("your") Or temptalk.Text.Contains("Your") Or temptalk.Text.Contains("you are") Or temptalk.Text.Contains("You are") Or temptalk.Text.Contains("You Are") Or temptalk.Text.Contains("You're") Or temptalk.Text.Contains("you're") Or temptalk.Text.Contains("you'r") Or temptalk.Text.Contains("You'r") And temptalk.Text.Contains("idiot") Or temptalk.Text.Contains("Idiot") Or temptalk.Text.Contains("IDIOT") Or temptalk.Text.Contains("Mad") Or temptalk.Text.Contains("mad") Or temptalk.Text.Contains("MAD") Then
+        ElseIf (temptalk.Text.Contains("your") Or temptalk.Text.Contains("Your") Or temptalk.Text.Contains("you are") Or temptalk.Text.Contains("You are") Or temptalk.Text.Contains("You Are") Or temptalk.Text.Contains("You're") Or temptalk.Text.Contains("you're") Or temptalk.Text.Contains("you'r") Or temptalk.Text.Contains("You'r")) And (temptalk.Text.Contains("idiot") Or temptalk.Text.Contains("Idiot") Or temptalk.Text.Contains("IDIOT") Or temptalk.Text.Contains("Mad") Or temptalk.Text.Contains("mad") Or temptalk.Text.Contains("MAD")) Then
             ShowingChat.Text = ShowingChat.Text + vbNewLine + " PC: Don't tell that!! >:("
 
         ElseIf temptalk.Text.Contains("properly") Or temptalk.Text.Contains("Properly") Or temptalk.Text.Contains("PROPERLY") Or temptalk.Text.Contains("correctly") Or temptalk.Text.Contains("Correctly") Or temptalk.Text.Contains("CORRECTLY") Then
