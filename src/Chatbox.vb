@@ -30,10 +30,8 @@ Public Class Chatbox
         If Enterchat.Text = "" Then
             Exit Sub
         Else
-            ' No space is added here, unlike the Enter path. A message sent with the button only
-            ' matches a space-prefixed keyword after another word, so "Hey" alone and " Hey" via
-            ' Enter get different replies.
-            temptalk.Text = Enterchat.Text
+            ' The leading space is added as on the Enter path, so both get the same reply.
+            temptalk.Text = " " + Enterchat.Text
             ShowingChat.Text = ShowingChat.Text + vbNewLine + " Me: " & Enterchat.Text
             Enterchat.Text = ""
             Timer1.Start()
@@ -57,7 +55,7 @@ Public Class Chatbox
     ''' which is why each spelling and case is listed on its own.
     ''' </summary>
     Public Sub StartTalking()
-        ' Keywords with a leading space match only at the start of a word. The Enter path adds a
+        ' Keywords with a leading space match only at the start of a word. Enter and Send add a
         ' space in front of the message, so the first word can match too.
         If temptalk.Text.Contains(" Hey") Then
             ShowingChat.Text = ShowingChat.Text + vbNewLine + " PC: ya?"

@@ -45,11 +45,10 @@ Public Class ChatTests
         Assert.Equal("", chat.Enterchat.Text)
         Assert.Equal(" PC: hey!", AnswerOf(chat))
 
-        ' The Send button adds no leading space, so "hey" matches no keyword.
         chat.Enterchat.Text = "hey"
         chat.Send.PerformClick()
         Assert.Equal(" Me: hey", chat.ShowingChat.Lines.Last())
-        Assert.Equal(" PC: oh..", AnswerOf(chat))
+        Assert.Equal(" PC: hey!", AnswerOf(chat))
 
         Dim shown = chat.ShowingChat.Text
         PressEnter(chat.Enterchat)
