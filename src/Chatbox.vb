@@ -257,7 +257,7 @@ Public Class Chatbox
     End Sub
 
     Private Sub Copybtn_Click(sender As System.Object, e As System.EventArgs)
-        String.Copy(ShowingChat.Text.Length)
+        Clipboard.SetDataObject(ShowingChat.Text)
     End Sub
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
